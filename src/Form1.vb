@@ -24,10 +24,8 @@ Public Class Form1
         ' Mono's Binding drops the designer's formattingEnabled flag, and then a DBNull (no photo or
         ' date) pushed into a control throws; set again, the error is caught, and a photo that can't
         ' be shown is cleared rather than left from the previous employee, as .NET Framework does.
-        For Each control As Control In Controls
-            For Each binding As Binding In control.DataBindings
-                binding.FormattingEnabled = True
-            Next
+        For Each binding As Binding In Me.BindingContext(Me.PracownicyBindingSource).Bindings
+            binding.FormattingEnabled = True
         Next
         AddHandler ZdjeciePictureBox.DataBindings("Image").BindingComplete, Sub(s, args) If args.Exception IsNot Nothing Then ZdjeciePictureBox.Image = Nothing
         ' Mono's BindingSource.AddNew stays on the old record; this runs after it, on the new one.
